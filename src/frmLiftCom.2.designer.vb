@@ -1,0 +1,51 @@
+Partial Class frmLiftCom
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ButMegnyitas As System.Windows.Forms.Button
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ButMentes As System.Windows.Forms.Button
+    Friend WithEvents ButLetoltes As System.Windows.Forms.Button
+    Friend WithEvents ButFeltoltes As System.Windows.Forms.Button
+    Friend WithEvents ButSegitseg As System.Windows.Forms.Button
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents ToolTip2 As System.Windows.Forms.ToolTip
+    Friend WithEvents tabAlap As System.Windows.Forms.TabControl
+    Friend WithEvents TapPage0 As System.Windows.Forms.TabPage
+    Friend WithEvents GrpTelefonszámok As System.Windows.Forms.GroupBox
+    Friend WithEvents grpFelügyeletiKözpont As System.Windows.Forms.GroupBox
+    Friend WithEvents grpNyitáskód As System.Windows.Forms.GroupBox
+    Friend WithEvents GrpÜgyfélazonosító As System.Windows.Forms.GroupBox
+    Friend WithEvents txbÜgyfélazonosító As System.Windows.Forms.TextBox
+    Friend WithEvents GrpFelügyelet1 As System.Windows.Forms.GroupBox
+    Friend WithEvents txbFelügyeletszám_4 As System.Windows.Forms.TextBox
+    Friend WithEvents txbFelügyeletszám_3 As System.Windows.Forms.TextBox
+    Friend WithEvents txbFelügyeletszám_2 As System.Windows.Forms.TextBox
+    Friend WithEvents txbFelügyeletszám_1 As System.Windows.Forms.TextBox
+    Friend WithEvents txbFelügyeletszám_0 As System.Windows.Forms.TextBox
+    Friend WithEvents grpÉlőszavasÜzenet As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents txbTelefonszám_4 As System.Windows.Forms.TextBox
+    Friend WithEvents txbTelefonszám_3 As System.Windows.Forms.TextBox
+    Friend WithEvents txbTelefonszám_2 As System.Windows.Forms.TextBox
+    Friend WithEvents txbTelefonszám_1 As System.Windows.Forms.TextBox
+    Friend WithEvents txbTelefonszám_0 As System.Windows.Forms.TextBox
+    Friend WithEvents grpSMS As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents txbSmsszám_4 As System.Windows.Forms.TextBox
+    Friend WithEvents txbSmsszám_3 As System.Windows.Forms.TextBox
+    Friend WithEvents txbSmsszám_2 As System.Windows.Forms.TextBox
+    Friend WithEvents txbSmsszám_1 As System.Windows.Forms.TextBox
+    Friend WithEvents txbSmsszám_0 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents txbSmsSzöveg As System.Windows.Forms.TextBox
+    Friend WithEvents grbIndítóBemenet As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox28 As System.Windows.Forms.GroupBox
+    Friend WithEvents butPolaritásLeállító_4 As System.Windows.Forms.Button
+    Friend WithEvents butPolaritás_3 As System.Windows.Forms.Button
+    Friend WithEvents butPolaritás_2 As System.Windows.Forms.Button
+    Friend WithEvents butPolaritás_1 As System.Windows.Forms.Button
+    Friend WithEvents butPolaritás_0 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox16 As System.Windows.Forms.GroupBox
+    Friend WithEvents radBemenetLeállító_4 As System.Windows.Forms.RadioButton
+    Friend WithEvents radBemenetEletjel_5 As System.Windows.Forms.RadioButton
+End Class

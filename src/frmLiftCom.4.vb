@@ -1,0 +1,4 @@
+Partial Public Class frmLiftCom
+    Inherits System.Windows.Forms.Form
+
+End Class
