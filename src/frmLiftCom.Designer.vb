@@ -2284,7 +2284,7 @@ Partial Class frmLiftCom
         'sptSorosPort
         '
         Me.sptSorosPort.BaudRate = 19200
-        Me.sptSorosPort.DiscardNull = True
+        If Type.GetType("Mono.Runtime") Is Nothing Then Me.sptSorosPort.DiscardNull = True ' Mono's SerialPort throws NotImplementedException here
         '
         'Timer1
         '

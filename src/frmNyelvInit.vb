@@ -10,7 +10,7 @@ Public Class frmNyelvInit
             Ok = 1
             frmLiftCom.NYELV = cmbAlapnyelv.SelectedIndex
             frmLiftCom.cmbNyelv.Text = cmbAlapnyelv.Text
-            Me.Dispose()
+            Me.Close()
         End If
 
     End Sub
