@@ -492,6 +492,7 @@ Partial Public Class frmLiftCom
     End Sub
 
     Private Sub cmbContactId_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbContactId.SelectedIndexChanged
+        If cmbContactId.SelectedIndex < 0 Then Exit Sub ' Mono raises this with -1 when the selected entry is removed
         txbUzenetkod.Text = lstContactId.Items(cmbContactId.SelectedIndex)
 
     End Sub

@@ -47,6 +47,30 @@ Friend Module Ui
             End Sub)
     End Sub
 
+    ''' <summary>Raises a control's own event handler, as its On... method does when the user acts.</summary>
+    Public Sub Raise(control As Control, method As String, e As EventArgs)
+        GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(control, {e})
+    End Sub
+
+    ''' <summary>Types keys into a box: each goes through KeyPress, and lands as the handler left it unless handled.</summary>
+    Public Sub Type(box As TextBox, keys As String)
+        For Each key As Char In keys
+            Dim e As New KeyPressEventArgs(key)
+            Raise(box, "OnKeyPress", e)
+            If e.Handled Then Continue For
+            If e.KeyChar = ControlChars.Back Then box.Text = box.Text.Substring(0, Math.Max(0, box.Text.Length - 1)) Else box.AppendText(e.KeyChar)
+        Next
+    End Sub
+
+    ''' <summary>Selects the tab page that holds control, as a user does before using it.</summary>
+    Public Sub Reveal(control As Control)
+        Dim page As Control = control
+        Do Until TypeOf page Is TabPage
+            page = page.Parent
+        Loop
+        Main.tabAlap.SelectedTab = DirectCast(page, TabPage)
+    End Sub
+
     ''' <summary>Runs action on the UI thread; fails when it throws, or when a dialog was not answered as queued.</summary>
     Public Sub Run(action As Action, Optional seconds As Integer = 120)
         StartThread()
@@ -61,13 +85,15 @@ Friend Module Ui
                                                   End Try
                                                   done.Set()
                                               End Sub))
-        If Not done.WaitOne(seconds * 1000) Then Throw New TimeoutException("UI action still running; dialogs: " & String.Join(", ", Seen))
-        If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
+        Dim finished As Boolean = done.WaitOne(seconds * 1000)
+        Dim left As Integer
         SyncLock answers
-            Dim left As Integer = answers.Count
+            left = answers.Count
             answers.Clear()
-            Assert.True(left = 0 AndAlso Not Seen.Any(Function(s) s.StartsWith("!")), left & " answers unused; dialogs: " & String.Join(", ", Seen))
         End SyncLock
+        If Not finished Then Throw New TimeoutException("UI action still running; dialogs: " & String.Join(", ", Seen))
+        If failure IsNot Nothing Then ExceptionDispatchInfo.Capture(failure).Throw()
+        Assert.True(left = 0 AndAlso Not Seen.Any(Function(s) s.StartsWith("!")), left & " answers unused; dialogs: " & String.Join(", ", Seen))
     End Sub
 
     ''' <summary>Closes the program's main form and ends the UI thread.</summary>
