@@ -38,7 +38,7 @@ Module Unit
         If File.Exists(StatePath) Then
             Load()
         Else
-            For Each pair In {"EC=0", "RI=120", "HI=1", "HA=9", "MI=8", "QT=1", "BI=3"}
+            For Each pair In {"EC=0", "RI=120", "HI=1", "HA=9", "MI=8", "QT=1", "BI=3", "E1=1,101", "E2=3,101", "E3=1,101", "E4=1,101", "EE=6,602"}
                 Settings(pair.Substring(0, 2)) = pair.Substring(3)
             Next
             Save()
