@@ -245,6 +245,7 @@ Public Class FormTests
                    F.numBeszélgetés.Value = 9
                    F.cmbContactId.Items.Insert(0, "x")
                    F.lstContactId.Items.Insert(0, "x")
+                   F.lsvEseménynapló.Items.Add("2023.05.01 10:00").SubItems.AddRange({"x", "", ""})
                    F.ButAlapbeállítás.PerformClick()
                    Assert.Equal({"LiftCom", "", "120"}, {F.txbJelszó.Text, F.txbTelefonszám_0.Text, F.txbReleidozites.Text})
                    Assert.True(F.radReléBeKi.Checked)
