@@ -71,6 +71,7 @@ Partial Public Class frmLiftCom
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
 
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then e.Graphics.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0) ' Mono prints in points, not in hundredths of an inch, and keeps the transform from page to page
         Dim balmargó As Integer = 40
         Dim X_Catégoria As Integer = 150
         Dim X_Megjegyzés As Integer = 590

@@ -1,4 +1,4 @@
-Imports System.Drawing.Printing
+﻿Imports System.Text.RegularExpressions
 Imports System.IO
 
 <Collection("UI")>
@@ -89,7 +89,9 @@ Public Class FileTests
         Dim rows = Enumerable.Range(1, 130).SelectMany(Function(i) {"2023.05.01 10:" & i, "Esemény " & i, "", "+3630" & i})
         Dim longLog As String = Temp()
         File.WriteAllLines(longLog, lines.Take(count).Concat({"130"}).Concat(rows).Concat(lines.Skip(count + 13)))
-        Dim preview As New PreviewPrintController()
+        Dim pdfs As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Directory.CreateDirectory(pdfs)
+        Dim before As String() = Directory.GetFiles(pdfs)
         Ui.Start(1)
         Ui.Answer("OK")
         Ui.AnswerFile(longLog, "Open")
@@ -99,11 +101,32 @@ Public Class FileTests
                    F.ButNomtatás.PerformClick()
                    F.ButMegnyitas.PerformClick()
                    Assert.Equal(130, F.lsvEseménynapló.Items.Count)
-                   F.PrintDocument1.PrintController = preview
                    F.ButNomtatás.PerformClick()
                End Sub)
         Assert.Equal(Mondatok(1, 125), Ui.Seen(0))
-        Assert.Equal(3, preview.GetPreviewPageInfo().Length)
         File.Delete(longLog)
+        ' The PDF queue writes its file a moment after the job; pdftotext -bbox gives each word and its box.
+        Dim words As String = ""
+        For i As Integer = 1 To 120
+            Dim pdf As String = Directory.GetFiles(pdfs).Except(before).FirstOrDefault()
+            If pdf IsNot Nothing Then
+                Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", "-bbox """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                words = p.StandardOutput.ReadToEnd()
+                p.WaitForExit()
+                If p.ExitCode = 0 AndAlso words.Contains("</doc>") Then Exit For
+            End If
+            Threading.Thread.Sleep(500)
+        Next
+        Dim pages = Regex.Split(words, "<page ").Skip(1).ToArray()
+        Assert.Equal(3, pages.Length)
+        ' Each page has its page-number line, and at the same height: the scale must not grow from page to page.
+        Dim numbers = pages.Select(Function(p, n) Regex.Match(p, "yMin=""([0-9.]+)""[^>]*>Page</word>\s*<word [^>]*>" & (n + 1) & "</word>")).ToArray()
+        Assert.All(numbers, Sub(m) Assert.True(m.Success))
+        Assert.Single(numbers.Select(Function(m) CInt(Val(m.Groups(1).Value))).Distinct())
+        Dim width As Double = Val(Regex.Match(pages(2), "width=""([0-9.]+)""").Groups(1).Value)
+        Assert.Equal(130, Regex.Matches(words, ">10:[0-9]+</word>").Count)
+        Assert.Matches(">10:130</word>", pages(2))
+        Dim last As Match = Regex.Match(pages(2), "xMax=""([0-9.]+)""[^>]*>\+3630130</word>")
+        Assert.True(last.Success AndAlso Val(last.Groups(1).Value) <= width)
     End Sub
 End Class
