@@ -11,6 +11,8 @@ dotnet build "$root/src/LiftCom900.vbproj" -c Release -nologo -v q
 dotnet build "$root/stubs/LiftComUnit/LiftComUnit.vbproj" -c Release -nologo -v q
 mkdir -p "$root/stubs/bin"
 gcc -shared -fPIC -o "$root/stubs/bin/libcomport.so" "$root/stubs/comport.c" -ldl
+# Mono's file dialog falls back to ~/Desktop when the folder it remembers is gone, and stays open without it
+mkdir -p "$HOME/Desktop"
 cd "$bin"
 if [ -z "$state" ]; then state=$bin/unit.txt; rm -f "$state"; fi
 rm -f COM3 unit

@@ -7,6 +7,8 @@ dotnet build "$root/tests/LiftCom900.Tests.vbproj" -c Release -nologo -v q
 mkdir -p "$root/stubs/bin"
 gcc -shared -fPIC -o "$root/stubs/bin/libcomport.so" "$root/stubs/comport.c" -ldl
 packages=$(dotnet nuget locals global-packages --list | sed 's/^global-packages: *//')
+# Mono's file dialog falls back to ~/Desktop when the folder it remembers is gone, and stays open without it
+mkdir -p "$HOME/Desktop"
 cd "$root/tests/bin/Release/net48"
 status=0
 LD_PRELOAD="$root/stubs/bin/libcomport.so" xvfb-run -a -s "-screen 0 1280x1024x24" \
