@@ -502,7 +502,7 @@ Module Rs232
 
             ''' Ha itt vagyunk, akkor át kell küldenünk a Dátum-Idő információt.
 
-            Érték = Format(Date.Now, "yy") & Format(Date.Now, "MM") & Format(Date.Now, "dd") & Format(Date.Now, "HH") & Format(Date.Now, "mm") & Format(Date.Now, "ss") & "08"
+            Érték = Format(Date.Now, "yyMMddHHmmss") & "08"
             frmLiftCom.sptSorosPort.Write(Érték)
 
             Kiolvasott = "Datum-Ido kikuldve."

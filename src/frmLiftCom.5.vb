@@ -128,11 +128,9 @@ Partial Public Class frmLiftCom
     Private Sub Bemenetvaltas(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles radBemenet_0.Click, radBemenetEletjel_5.Click, radBemenetLeállító_4.Click, radBemenet_3.Click, radBemenet_2.Click, radBemenet_1.Click
         Dim k As Integer
 
-        ' Input 4 has no stored field data. Its fields are not saved when leaving it and are not
-        ' shown when entering it; data slot 4 is displayed for input 5.
-        If Bemenetszam <> 4 Then
-            Adatrogzites()
-        End If
+        ' Input 4 has no stored field data. Adatrogzites keeps only the shared lists when leaving it,
+        ' and its fields are not shown when entering it; data slot 4 is displayed for input 5.
+        Adatrogzites()
 
         ' The input number is the last character of the sender's name, so every radio button
         ' handled here must end in a digit equal to its index in Bemenetgombok:
@@ -341,14 +339,17 @@ Partial Public Class frmLiftCom
     Private Sub Adatrogzites()
 
         'Bemenet-funkció adatelemeinek adatrögzítése
+        ' With input 4 selected the fields still hold the previous input's data, so only the shared
+        ' lists are taken and slot 4 keeps input 5's data.
         For k = 0 To 4
-            Telefonszámok(LogikaiBemenet, k) = Telefonszamok_txb(k).Text
-            Smsszámok(LogikaiBemenet, k) = Smsszamok_txb(k).Text
+            If Bemenetszam <> 4 Then Telefonszámok(LogikaiBemenet, k) = Telefonszamok_txb(k).Text
+            If Bemenetszam <> 4 Then Smsszámok(LogikaiBemenet, k) = Smsszamok_txb(k).Text
             ' These two number lists are not per input. All inputs share the same five entries.
             SmsÜzenetszámok(k) = Uzenetszamok_txb(k).Text
             Orchideaszámok(k) = Orchideaszamok_txb(k).Text 'Orchidea üzenet cél számát beolvassa
-            Felügyeletszámok(LogikaiBemenet, k) = Felugyeletszamok_txb(k).Text
+            If Bemenetszam <> 4 Then Felügyeletszámok(LogikaiBemenet, k) = Felugyeletszamok_txb(k).Text
         Next
+        If Bemenetszam = 4 Then Exit Sub
         Smsszövegek(LogikaiBemenet) = txbSmsSzöveg.Text
         Uzenetindex(LogikaiBemenet) = cmbContactId.SelectedIndex
         ' The type codes are 1 for event, 3 for restore and 6 for status. If no radio button is

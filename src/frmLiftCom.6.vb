@@ -452,8 +452,11 @@ Partial Public Class frmLiftCom
             ' partway.
             Me.Text = Programnév(NYELV) & " - " & "[" & OpenFileDialog1.FileName & "]"
             fájl = New StreamReader(OpenFileDialog1.FileName)
-            Beallitas_string_feltoltese(1, fájl)
-            fájl.Close()
+            Try
+                Beallitas_string_feltoltese(1, fájl)
+            Finally
+                fájl.Close()
+            End Try
             Adatkijelzes()
         End If
 

@@ -194,7 +194,7 @@ Partial Public Class frmLiftCom
         If Hibavizsgálat() = True Then Exit Sub
         'Üríttetjük e az eseménynaplót?
         If MessageBox.Show(Nyelvek.Mondatok(NYELV, 141), Nyelvek.Mondatok(NYELV, 142), MessageBoxButtons.YesNo, MessageBoxIcon.Question, _
-            MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then Eseménynaplótörlés = True
+            MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then Eseménynaplótörlés = True Else Eseménynaplótörlés = False
         'Adatok rögzítése
         Adatrogzites()
         'Fő ablak letiltása

@@ -141,22 +141,24 @@ Partial Public Class frmLiftCom
         Dim X_Megjegyzés As Integer = 590
         Dim X_Dátum As Integer = 690
         Dim Szöveg As String = ""
+        Dim Betű As New Font("Microsoft Sans Serif", 8, FontStyle.Regular)
 
         '1. 
         Szöveg = lsvEseménynapló.Items.Item(listaindex).SubItems(0).Text ' 1.mező: Dátum/idő     
-        e.Graphics.DrawString(Szöveg, New Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, balmargó, Y_pozíció)
+        e.Graphics.DrawString(Szöveg, Betű, Brushes.Black, balmargó, Y_pozíció)
 
         '2.
         Szöveg = lsvEseménynapló.Items.Item(listaindex).SubItems(1).Text ' 2.mező: Esemény kategória       
-        e.Graphics.DrawString(Szöveg, New Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, X_Catégoria, Y_pozíció)
+        e.Graphics.DrawString(Szöveg, Betű, Brushes.Black, X_Catégoria, Y_pozíció)
 
         '3
         Szöveg = lsvEseménynapló.Items.Item(listaindex).SubItems(2).Text ' 3.mező: Esemény megjegyzés      
-        e.Graphics.DrawString(Szöveg, New Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, X_Megjegyzés, Y_pozíció)
+        e.Graphics.DrawString(Szöveg, Betű, Brushes.Black, X_Megjegyzés, Y_pozíció)
 
         '4.
         Szöveg = lsvEseménynapló.Items.Item(listaindex).SubItems(3).Text ' 4.mező: Idő
-        e.Graphics.DrawString(Szöveg, New Font("Microsoft Sans Serif", 8, FontStyle.Regular), Brushes.Black, X_Dátum, Y_pozíció)
+        e.Graphics.DrawString(Szöveg, Betű, Brushes.Black, X_Dátum, Y_pozíció)
+        Betű.Dispose()
 
     End Sub
 

@@ -47,6 +47,9 @@ Public Class FileTests
         Ui.AnswerFile(saved, "Save")
         Ui.Run(Sub()
                    F.ButMegnyitas.PerformClick()
+                   ' Input 4 shows no fields of its own: they still hold input 1's, which must not reach slot 4.
+                   F.radBemenet_1.PerformClick()
+                   F.radBemenetLeállító_4.PerformClick()
                    F.ButMentes.PerformClick()
                End Sub)
         Assert.Equal(File.ReadAllLines(Sample), File.ReadAllLines(saved))

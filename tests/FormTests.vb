@@ -34,8 +34,9 @@ Public Class FormTests
                    F.radBemenetLeállító_4.PerformClick()
                    Assert.False(F.GrpTelefonszámok.Enabled)
                    Assert.Equal("+3651", F.txbTelefonszám_0.Text)
+                   F.txbSmsÜzenetszám_0.Text = "+3641"
                    F.radBemenet_0.PerformClick()
-                   Assert.Equal({"+3611", "+3612", "első"}, {F.txbTelefonszám_0.Text, F.txbFelügyeletszám_1.Text, F.txbSmsSzöveg.Text})
+                   Assert.Equal({"+3611", "+3612", "első", "+3641"}, {F.txbTelefonszám_0.Text, F.txbFelügyeletszám_1.Text, F.txbSmsSzöveg.Text, F.txbSmsÜzenetszám_0.Text})
                    F.radBemenet_1.PerformClick()
                    Assert.Equal("+3621", F.txbTelefonszám_0.Text)
                    F.radBemenetEletjel_5.PerformClick()

@@ -109,6 +109,29 @@ Public Class SerialTests
     End Sub
 
     <Fact>
+    Public Sub J12_An_upload_stopped_by_a_wrong_password_leaves_the_log_to_the_next_answer()
+        Using line As New UnitLine("language=0", "password=LiftCom", "event=2023.05.01 10:00,1,0,0,0,0")
+            Ui.Start(0)
+            Ui.Answer("Yes")
+            Ui.Answer("Yes")
+            Password("rossz")
+            Ui.Answer("OK")
+            Ui.Answer("butMégse")
+            Ui.Answer("Yes")
+            Ui.Answer("No")
+            Password("LiftCom")
+            Ui.Answer("OK")
+            Ui.Run(Sub()
+                       Ui.Main.txbSajatszam.Text = "+36301111111"
+                       Ui.Main.ButFeltoltes.PerformClick()
+                       Ui.Main.ButFeltoltes.PerformClick()
+                   End Sub)
+            Assert.Equal("+36301111111", line.Value("SS"))
+            Assert.Single(line.Values("event"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub J13_GSM_test_shows_signal_and_voltage()
         Using line As New UnitLine("language=1", "signal=31", "voltage=118")
             Ui.Start(1)
