@@ -193,8 +193,8 @@ Partial Public Class frmLiftCom
         'Hibavizsgálat
         If Hibavizsgálat() = True Then Exit Sub
         'Üríttetjük e az eseménynaplót?
-        If MessageBox.Show(Nyelvek.Mondatok(NYELV, 141), Nyelvek.Mondatok(NYELV, 142), MessageBoxButtons.YesNo, MessageBoxIcon.Question, _
-            MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then Eseménynaplótörlés = True Else Eseménynaplótörlés = False
+        Eseménynaplótörlés = MessageBox.Show(Nyelvek.Mondatok(NYELV, 141), Nyelvek.Mondatok(NYELV, 142), MessageBoxButtons.YesNo, MessageBoxIcon.Question, _
+            MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes
         'Adatok rögzítése
         Adatrogzites()
         'Fő ablak letiltása
