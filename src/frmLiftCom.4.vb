@@ -1,4 +1,0 @@
-Partial Public Class frmLiftCom
-    Inherits System.Windows.Forms.Form
-
-End Class
