@@ -1,5 +1,4 @@
 Imports System.Security.Cryptography
-Imports LiftCom_900.LiftComCommon
 Imports System.Drawing.Printing
 
 <Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
