@@ -1,6 +1,6 @@
 Public Class frmJelszó
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butMehet.Click
+    Private Sub butMehet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butMehet.Click
 
         JELSZÓ_RENDBEN = False ' Alapból hamis értékű.
 
@@ -24,7 +24,7 @@ Public Class frmJelszó
 
     Private Sub txbJelszó_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txbJelszó.KeyPress
         ' Pressing Enter in the box works like the OK button.
-        If e.KeyChar = ControlChars.Cr Then Button1_Click(sender, e)
+        If e.KeyChar = ControlChars.Cr Then butMehet_Click(sender, e)
     End Sub
 
     Private Sub butMégse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butMégse.Click

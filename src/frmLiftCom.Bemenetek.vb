@@ -4,7 +4,7 @@ Imports System.IO.Ports
 Partial Public Class frmLiftCom
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmLiftCom_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'Nyelvválasztás
         If System.IO.File.Exists(AppDomain.CurrentDomain.BaseDirectory & "LiftCom.ini") Then 'az ini állomány beolvasása, nyelvfájl kiválasztása
@@ -407,7 +407,7 @@ Partial Public Class frmLiftCom
 
     End Sub
 
-    Private Sub txbEsemenykod_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txbÜgyfélazonosító.KeyPress, txbUzenetkod.KeyPress
+    Private Sub txbÜgyfélazonosító_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txbÜgyfélazonosító.KeyPress, txbUzenetkod.KeyPress
         ' The key is uppercased before the range check, so a to f are accepted as A to F. Only the
         ' hex digits 0 to 9, A to F and backspace get through.
         e.KeyChar = UCase(e.KeyChar)

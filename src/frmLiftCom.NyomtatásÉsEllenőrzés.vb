@@ -178,7 +178,7 @@ Partial Public Class frmLiftCom
     ''' <summary>
     ''' Typed keys other than 0-9 and Backspace are discarded.
     ''' </summary>
-    Private Sub txbCiklusidő_KeyPress_1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txbCiklusidő.KeyPress
+    Private Sub txbCiklusidő_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txbCiklusidő.KeyPress
         If (e.KeyChar < "0" Or e.KeyChar > "9") And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If

@@ -1,7 +1,7 @@
 Public Class frmNyelvInit
     Dim Ok As Byte
 
-    Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmNyelvInit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
 
