@@ -31,8 +31,8 @@ Partial Public Class frmLiftCom
 
         Nyelvek.Mondatbetöltő(NYELV, 1) 'választott nyelvi elemek betöltése
 
-        NumMikrofon.Value = 8 'Mivel a hangerőszabályzók alapbeállításban 0 értéken hangosnak számítanak ezért az eredetihez képest eltolt skálát kell alkalmazni, ezt ellensúlyozza az, hogy inicializáláskor ezeken más értéket kell beállítani.
-        NumHangszoro.Value = 9
+        NumMikrofon.Value = MIKROFON_ERZEKENYSEG 'Mivel a hangerőszabályzók alapbeállításban 0 értéken hangosnak számítanak ezért az eredetihez képest eltolt skálát kell alkalmazni, ezt ellensúlyozza az, hogy inicializáláskor ezeken más értéket kell beállítani.
+        NumHangszoro.Value = HANGSZORO_HANGERO
 
         Bemenetpolaritasok(0) = True 'csak feltölti értékkel
         Bemenetpolaritasok(1) = True

@@ -303,9 +303,9 @@ Partial Public Class frmLiftCom
         txbOm.Text = Mondatok(NYELV, 133)
         NumQuit.Value = 1
 
-        NumHangszoro.Value = 9
-        NumMikrofon.Value = 8
-        numBeszélgetés.Value = 3
+        NumHangszoro.Value = HANGSZORO_HANGERO
+        NumMikrofon.Value = MIKROFON_ERZEKENYSEG
+        numBeszélgetés.Value = BESZELGETES_IDO
 
         ' The flag is set before the list is cleared and redrawn.
         Eseménynaplótörlés = True
