@@ -5,9 +5,6 @@ Imports System.IO
 Partial Public Class frmLiftCom
     Inherits System.Windows.Forms.Form
 
-#Region " Page 1 "
-
-
     Private Sub txbContactId_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txbContactId.TextChanged
         ' Recording needs a message code of exactly 3 characters and a non-empty contact ID. This
         ' check runs only when txbContactId changes.
@@ -17,11 +14,6 @@ Partial Public Class frmLiftCom
             butRogzites.Enabled = False
         End If
     End Sub
-
-#End Region
-
-
-#Region " Page 2 "
 
     Private Sub butBejegyzesTorlese_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles butBejegyzesTorlese.Click
@@ -181,11 +173,6 @@ Partial Public Class frmLiftCom
         lstPreferalt.Focus()
     End Sub
 
-#End Region
-
-
-#Region " Page 3 "
-
     Private Sub txbContactId_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) _
     Handles txbContactId.KeyPress
         If (txbUzenetkod.Text = "" And e.KeyChar = ControlChars.Cr) Then
@@ -193,9 +180,6 @@ Partial Public Class frmLiftCom
             txbUzenetkod.Focus()
         End If
     End Sub
-
-#End Region
-
 
 #Region " Fájl "
 
