@@ -15,7 +15,6 @@ Module Rs232
         Dim st As String
 
         Hiba = False
-        Nyelv = Nyelv
 
         ''' Itt megnézzük, hogy melyik COM porton van a lift.
         frmLiftCom.sptSorosPort.WriteTimeout = 1000
@@ -661,7 +660,7 @@ feltétel:
 
         szöveg_fo = ""
 
-        For i = 0 To CInt(szöveg.Length) - 1
+        For i = 0 To szöveg.Length - 1
 
             ''' Alpha csatornájú fájlok átkonvertálása.
             karakter = szöveg.Substring(i, 1)

@@ -87,7 +87,7 @@ Partial Public Class frmLiftCom
             'Adatletöltés
             frmKommunikacio.labLetoltesFolyamatban.Text = Nyelvek.Mondatok(NYELV, 144)
             'A készülék kap egy parancsot amivel az adatátvitel alatt várakozik
-            Üzenet = Parancsküldés("7")
+            Parancsküldés("7")
             frmKommunikacio.labLetoltesFolyamatban.Text = Nyelvek.Mondatok(NYELV, 146)
 
             'Saját szám kiolvasása
@@ -262,7 +262,7 @@ Partial Public Class frmLiftCom
             'Adatfeltöltés
             frmKommunikacio.labLetoltesFolyamatban.Text = Nyelvek.Mondatok(NYELV, 144)
             'A készülék kap egy parancsot amivel az új adatokat várhatja az adatfeltöltés alatt
-            Üzenet = Parancsküldés("7")
+            Parancsküldés("7")
             frmKommunikacio.labLetoltesFolyamatban.Text = Nyelvek.Mondatok(NYELV, 145)
 
             'Jelszó kiküldése
@@ -308,17 +308,13 @@ Partial Public Class frmLiftCom
             End If
 
             'Hangszoró erősítés kiküldése
-            Üzenet = NumHangszoro.Value
-            SendParaméter(Nyelvek.Kulcsszavak(NYELV, 23) & Üzenet)
+            SendParaméter(Nyelvek.Kulcsszavak(NYELV, 23) & NumHangszoro.Value)
             'Mikrofon erősítés kiküldése
-            Üzenet = NumMikrofon.Value
-            SendParaméter(Nyelvek.Kulcsszavak(NYELV, 46) & Üzenet)
+            SendParaméter(Nyelvek.Kulcsszavak(NYELV, 46) & NumMikrofon.Value)
             'Beszélgetésnél kommunikáció ellenőrzés kiküldése(%)
-            Üzenet = NumQuit.Value
-            SendParaméter(";QT:" & Üzenet)
+            SendParaméter(";QT:" & NumQuit.Value)
             'Beszélgetés időkorlát kiküldése
-            Üzenet = numBeszélgetés.Value
-            SendParaméter(Nyelvek.Kulcsszavak(NYELV, 71) & Üzenet)
+            SendParaméter(Nyelvek.Kulcsszavak(NYELV, 71) & numBeszélgetés.Value)
             'Adatfeltöltés lezárása
             Parancsküldés("4")
 
@@ -472,7 +468,6 @@ Partial Public Class frmLiftCom
                     I = Nyelvek.Kulcsszavak(NYELV, 91)
                 End If
                 '1-5.sms szövegének az olvasása
-                Lekérdez = Nyelvek.Kulcsszavak(NYELV, 1).Substring(0, 2) & I & ":?"
                 '";6:Aaaaaaa1,12345678,87654321;7:Aaaaaa2,87654321,12345678...";
                 Lekérdez = RecParaméter(Nyelvek.Kulcsszavak(NYELV, 1).Substring(0, 2) & I & ":?")
                 Smsszövegek(I1) = Szövegdekódoló(Lekérdez)
@@ -567,7 +562,7 @@ Partial Public Class frmLiftCom
                 End Select
             Next
             If Eredmény.Substring(Eredmény.Length - 1, 1) = "," Then Eredmény = Eredmény.Substring(0, Eredmény.Length - 1)
-            I = SendParaméter(Eredmény)
+            SendParaméter(Eredmény)
         Next
     End Sub
 

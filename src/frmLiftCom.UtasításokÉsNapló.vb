@@ -36,11 +36,11 @@ Partial Public Class frmLiftCom
     Private Sub EseménykódokKiküldése()
         Dim Üzenet As String
         For telj As Integer = 0 To 4
-            Üzenet = Kulcsszavak(NYELV, 39).Substring(0, 2) & CStr(telj + 1) & ":"
+            Üzenet = Kulcsszavak(NYELV, 39).Substring(0, 2) & (telj + 1) & ":"
             ' The fifth entry uses keyword 43 as its whole prefix, in place of the two-letter
             ' prefix plus number used by entries 1 to 4.
             If telj = 4 Then Üzenet = Kulcsszavak(NYELV, 43)
-            Üzenet &= CStr(Uzenettipus(telj)) & "," & lstContactId.Items(Uzenetindex(telj))
+            Üzenet &= Uzenettipus(telj) & "," & lstContactId.Items(Uzenetindex(telj))
             SendParaméter(Üzenet)
         Next
     End Sub
@@ -53,10 +53,9 @@ Partial Public Class frmLiftCom
     ''' <param name="Kulcsszó">a küldendő kulcsszó a dobozbeli érték előtt</param>
     Private Sub Számkiküldés(ByVal objTxb As TextBox, ByVal Kulcsszó As String)
         Dim objTxt As String = objTxb.Text
-        Dim Eredmény As String
         ' An empty box is sent as "0", so the unit always receives a number after the keyword.
         If objTxt = "" Then objTxt = "0"
-        Eredmény = SendParaméter(Kulcsszó & objTxt)
+        SendParaméter(Kulcsszó & objTxt)
     End Sub
 
     ''' <summary>
@@ -78,8 +77,7 @@ Partial Public Class frmLiftCom
                 Else
                     Sorszam = Kulcsszavak(NYELV, 91)
                 End If
-                Dim eredmény As String = SendParaméter(Kulcsszavak(NYELV, 1).Substring(0, 2) & Sorszam & ":" &
-                                                       Szövegkódoló(Smsszövegek(telj)))
+                SendParaméter(Kulcsszavak(NYELV, 1).Substring(0, 2) & Sorszam & ":" & Szövegkódoló(Smsszövegek(telj)))
             Next
         ElseIf cél = 1 Then
 
@@ -108,7 +106,7 @@ Partial Public Class frmLiftCom
         For telj As Integer = 0 To 4
             Üzenet = Kulcsszavak(NYELV, 52).Substring(0, 2)
             If Not telj = 4 Then
-                Üzenet &= CStr(telj + 1)
+                Üzenet &= telj + 1
             Else
                 Üzenet = Kulcsszavak(NYELV, 56).Substring(0, 3)
             End If
@@ -121,7 +119,7 @@ Partial Public Class frmLiftCom
             Else
                 Üzenet &= "NO"
             End If
-            Dim eredmény As String = SendParaméter(Üzenet)
+            SendParaméter(Üzenet)
         Next telj
     End Sub
 
@@ -134,7 +132,7 @@ Partial Public Class frmLiftCom
         Else
             Üzenet &= Kulcsszavak(NYELV, 98)
         End If
-        Dim eredmény As String = SendParaméter(Üzenet)
+        SendParaméter(Üzenet)
 
     End Sub
 
@@ -150,7 +148,7 @@ Partial Public Class frmLiftCom
             Üzenet &= Kulcsszavak(NYELV, 100)
         End If
 
-        Dim eredmény As String = SendParaméter(Üzenet)
+        SendParaméter(Üzenet)
 
     End Sub
 
@@ -182,12 +180,12 @@ Partial Public Class frmLiftCom
 
         ' Command "1" is sent before command "7", the same order as the SIM wipe uses with its own
         ' command.
-        Dim eredmény As String = Parancsküldés("1")
+        Parancsküldés("1")
 
         ' A sms ek számait állapítom meg..
         Me.Enabled = True
         frmKommunikacio.labLetoltesFolyamatban.Text = Mondatok(NYELV, 144)
-        eredmény = Parancsküldés("7")
+        Parancsküldés("7")
         frmKommunikacio.labLetoltesFolyamatban.Text = Mondatok(NYELV, 146)
 
         frmKommunikacio.Dispose()
@@ -348,14 +346,14 @@ KILÉP:
 
         frmKommunikacio.labFirmware.Text = "Firmware: " & RecParaméter(Kulcsszavak(NYELV, 31) & "?")
         ' Command "2" is sent only after a successful connection and the user's Yes.
-        Dim eredmény As String = Parancsküldés("2")
+        Parancsküldés("2")
 
         MessageBox.Show(Mondatok(NYELV, 104), Mondatok(NYELV, 102), MessageBoxButtons.OK, MessageBoxIcon.Information)
 
         ' A sms ek számait állapítom meg..
         Me.Enabled = True
         frmKommunikacio.labLetoltesFolyamatban.Text = Mondatok(NYELV, 144)
-        eredmény = Parancsküldés("7")
+        Parancsküldés("7")
         frmKommunikacio.labLetoltesFolyamatban.Text = Mondatok(NYELV, 146)
         frmKommunikacio.Dispose()
 
@@ -802,46 +800,46 @@ KILÉP1:
 
         '"Karbantartók"
         If chkHíváskorlátozás_E.Checked Then
-            Dim eredmény As String = SendParaméter(Kulcsszavak(NYELV, 58) & Kulcsszavak(NYELV, 93))
+            SendParaméter(Kulcsszavak(NYELV, 58) & Kulcsszavak(NYELV, 93))
 
         Else
-            Dim eredmény As String = SendParaméter(Kulcsszavak(NYELV, 58) & Kulcsszavak(NYELV, 94))
+            SendParaméter(Kulcsszavak(NYELV, 58) & Kulcsszavak(NYELV, 94))
 
         End If
 
 
         '"Tulajdonos"
         If chkHíváskorlátozás_T.Checked Then
-            Dim eredmény As String = SendParaméter(Kulcsszavak(NYELV, 17) & Kulcsszavak(NYELV, 93))
+            SendParaméter(Kulcsszavak(NYELV, 17) & Kulcsszavak(NYELV, 93))
 
         Else
-            Dim eredmény As String = SendParaméter(Kulcsszavak(NYELV, 17) & Kulcsszavak(NYELV, 94))
+            SendParaméter(Kulcsszavak(NYELV, 17) & Kulcsszavak(NYELV, 94))
 
         End If
 
         ' "Segély"
         If chkHíváskorlátozás_S.Checked Then
-            Dim eredmény As String = SendParaméter(Kulcsszavak(NYELV, 18) & Kulcsszavak(NYELV, 93))
+            SendParaméter(Kulcsszavak(NYELV, 18) & Kulcsszavak(NYELV, 93))
 
         Else
-            Dim eredmény As String = SendParaméter(Kulcsszavak(NYELV, 18) & Kulcsszavak(NYELV, 94))
+            SendParaméter(Kulcsszavak(NYELV, 18) & Kulcsszavak(NYELV, 94))
 
         End If
         ' "Biztonság"
         If chkHíváskorlátozás_B.Checked Then
-            Dim eredmény As String = SendParaméter(Kulcsszavak(NYELV, 57) & Kulcsszavak(NYELV, 93))
+            SendParaméter(Kulcsszavak(NYELV, 57) & Kulcsszavak(NYELV, 93))
 
         Else
-            Dim eredmény As String = SendParaméter(Kulcsszavak(NYELV, 57) & Kulcsszavak(NYELV, 94))
+            SendParaméter(Kulcsszavak(NYELV, 57) & Kulcsszavak(NYELV, 94))
 
         End If
         ' Here the test call setting goes out with the whole keyword 47 and values 93/94, while
         ' Életjel_Hívás_Kiküldő uses its first three letters with values 97/98.
         If chkTeszthívásKétCsengetéssel.Checked Then
-            Dim eredmény As String = SendParaméter(Kulcsszavak(NYELV, 47) & Kulcsszavak(NYELV, 93))
+            SendParaméter(Kulcsszavak(NYELV, 47) & Kulcsszavak(NYELV, 93))
 
         Else
-            Dim eredmény As String = SendParaméter(Kulcsszavak(NYELV, 47) & Kulcsszavak(NYELV, 94))
+            SendParaméter(Kulcsszavak(NYELV, 47) & Kulcsszavak(NYELV, 94))
 
 
         End If
