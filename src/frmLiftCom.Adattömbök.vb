@@ -10,9 +10,6 @@ Partial Public Class frmLiftCom
     Dim LogikaiBemenet As Byte = 0
 
     Dim Sorszam As Byte = 0
-    ''' <summary>
-    ''' The bound is the top index, so (4, 4) holds 5 x 5 entries, indexes 0 to 4.
-    ''' </summary>
     Dim Telefonszámok(4, 4) As String
     Dim Smsszámok(4, 4) As String
     Dim Felügyeletszámok(4, 4) As String
@@ -22,9 +19,6 @@ Partial Public Class frmLiftCom
     Dim Smsszövegek(4) As String
     Dim Uzenetindex(4) As Integer
     Dim Uzenettipus(4) As Byte
-    ''' <summary>
-    ''' Upper bound 3 gives four entries, one fewer than the arrays declared with 4.
-    ''' </summary>
     Dim IoIranyBe(3) As RadioButton
     Dim IoIranyKi(3) As RadioButton
     Dim Polaritasgombok(4) As Button
@@ -51,7 +45,6 @@ Partial Public Class frmLiftCom
                 components.Dispose()
             End If
         Finally
-            ' Kept in Finally so the base form is still disposed when components.Dispose throws.
             MyBase.Dispose(disposing)
         End Try
     End Sub

@@ -5,10 +5,6 @@ Imports System.Drawing.Printing
 Partial Public Class frmLiftCom
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Public constants are copied into the code that reads them when it is compiled. A change here
-    ''' reaches another assembly only after that assembly is rebuilt.
-    ''' </summary>
     Public Const MIKROFON_ERZEKENYSEG As Integer = 8
     Public Const HANGSZORO_HANGERO As Integer = 9
     Public Const BESZELGETES_IDO As Integer = 3
@@ -17,29 +13,16 @@ Partial Public Class frmLiftCom
     Private oldalszam As Integer
     Private sorszám As Integer
     Private listaindex As Integer
-    ''' <summary>
-    ''' Nothing until assigned, so members of this item cannot be read before then.
-    ''' </summary>
     Private objListview As ListViewItem
-    ''' <summary>
-    ''' Byte fields hold only 0 to 255. With Visual Basic's default overflow checking, a result
-    ''' outside that range throws OverflowException instead of wrapping.
-    ''' </summary>
     Private Epointer As Byte
     Private Páros As Boolean
     Private Eseménynaplótörlés As Boolean
     Private Leírás As String
-    ''' <summary>
-    ''' A Color field starts as Color.Empty, whose IsEmpty is True until a color is assigned.
-    ''' </summary>
     Private szín As System.Drawing.Color
     Private Eseménysztring As String
     Private Beallitas_string As String
     Private ReleUzemmod As Byte
     Private Alkalmazás As Byte
-    ''' <summary>
-    ''' Boolean fields start as False, so this reads False from construction until code sets it.
-    ''' </summary>
     Private FormLoad_lezajlott As Boolean
     Private Utolsó_Jelszó As String
 #Region " Windows Form Designer generated code "
@@ -99,10 +82,6 @@ Partial Public Class frmLiftCom
     Friend WithEvents radEsemeny As System.Windows.Forms.RadioButton
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
-    ''' <summary>
-    ''' SerialPort raises DataReceived and ErrorReceived on a worker thread, not the UI thread. A
-    ''' handler that touches controls on this form has to go through Invoke or BeginInvoke.
-    ''' </summary>
     Friend WithEvents sptSorosPort As System.IO.Ports.SerialPort
     ''' <summary>
     ''' This is the Windows Forms timer, so Tick runs on the UI thread. It is held back while that
@@ -180,10 +159,6 @@ Partial Public Class frmLiftCom
     Friend WithEvents numBeszélgetés As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label13 As System.Windows.Forms.Label
     Friend WithEvents grbNyelv As System.Windows.Forms.GroupBox
-    ''' <summary>
-    ''' SelectedIndex is -1 when nothing is selected, so code that uses it as an array index must
-    ''' handle that case first.
-    ''' </summary>
     Friend WithEvents cmbNyelv As System.Windows.Forms.ComboBox
     Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
     Friend WithEvents NumSzövegIsmétlésszám As System.Windows.Forms.NumericUpDown
