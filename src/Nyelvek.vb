@@ -818,7 +818,6 @@ Module Nyelvek
         ' The parameter hides the module-level Nyelv, so every lookup below uses the value passed
         ' in, not the field.
         frmLiftCom.Text = Programnév(Nyelv)
-        frmLiftCom.BackgroundImage = frmLiftCom.BackgroundImage
         frmLiftCom.ButMegnyitas.Text = Mondatok(Nyelv, 134)
         frmLiftCom.ButMentes.Text = Mondatok(Nyelv, 194)
         frmLiftCom.ButAlapbeállítás.Text = Mondatok(Nyelv, 2)
