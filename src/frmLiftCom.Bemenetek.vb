@@ -342,12 +342,14 @@ Partial Public Class frmLiftCom
         ' With input 4 selected the fields still hold the previous input's data, so only the shared
         ' lists are taken and slot 4 keeps input 5's data.
         For k = 0 To 4
-            If Bemenetszam <> 4 Then Telefonszámok(LogikaiBemenet, k) = Telefonszamok_txb(k).Text
-            If Bemenetszam <> 4 Then Smsszámok(LogikaiBemenet, k) = Smsszamok_txb(k).Text
+            If Bemenetszam <> 4 Then
+                Telefonszámok(LogikaiBemenet, k) = Telefonszamok_txb(k).Text
+                Smsszámok(LogikaiBemenet, k) = Smsszamok_txb(k).Text
+                Felügyeletszámok(LogikaiBemenet, k) = Felugyeletszamok_txb(k).Text
+            End If
             ' These two number lists are not per input. All inputs share the same five entries.
             SmsÜzenetszámok(k) = Uzenetszamok_txb(k).Text
             Orchideaszámok(k) = Orchideaszamok_txb(k).Text 'Orchidea üzenet cél számát beolvassa
-            If Bemenetszam <> 4 Then Felügyeletszámok(LogikaiBemenet, k) = Felugyeletszamok_txb(k).Text
         Next
         If Bemenetszam = 4 Then Exit Sub
         Smsszövegek(LogikaiBemenet) = txbSmsSzöveg.Text
